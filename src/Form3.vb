@@ -74,6 +74,12 @@ Public Class Form3
     End Sub
 
     Private Sub PictureBox2_Click(sender As Object, e As EventArgs) Handles PictureBox2.Click
+        save()
+        Form1.Show()
+        Me.Close()
+    End Sub
+
+    Private Sub save()
         Dim civet As Integer = 0
         Dim littleBee As Integer = 0
         For Each obj In Me.Controls
@@ -86,8 +92,6 @@ Public Class Form3
             End If
         Next
         File.WriteAllText(player + ".txt", Lbl_inf1.Text & "," & Lbl_inf2.Text & "," & Lbl_inf3.Text & "," & littleBee & "," & civet & "," & Lbl_inf5.Text & "," & Lbl_coffee1.Text & "," & Lbl_inf6.Text & "," & Lbl_coffee2.Text & "," & Lbl_inf7.Text & "," & Lbl_coffee3.Text & "," & Lbl_inf8.Text & "," & Lbl_cash1.Text)
-        Form1.Show()
-        Me.Close()
     End Sub
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
@@ -226,7 +230,7 @@ Public Class Form3
     End Sub
 
     ''' <summary>
-    ''' Unlike the shop button, this one pauses the farm without saving.
+    ''' Like the shop button, this one saves before Form8 reads the file.
     ''' </summary>
     Private Sub Btn_goTo2_Click(sender As Object, e As EventArgs) Handles Btn_goTo2.Click
         Timer1.Enabled = False
@@ -235,6 +239,7 @@ Public Class Form3
                 obj.pause()
             End If
         Next
+        save()
         Form8.players(player)
         Form8.Show()
     End Sub

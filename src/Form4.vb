@@ -26,8 +26,7 @@ Public Class Form4
     End Sub
 
     Private Sub PictureBox2_Click(sender As Object, e As EventArgs) Handles PictureBox2.Click
-        Form3.Show()
-        Cart1.finish()
+        Btn_goTo1_Click(sender, e)
     End Sub
 
     ''' <summary>

@@ -78,7 +78,7 @@ Public Class btn_goTo
                     If upper >= 5 Then
                         MsgBox("You can only have up to 5 users")
                     Else
-                        System.IO.File.AppendAllText("Player.txt", temTEXT & vbNewLine)
+                        System.IO.File.AppendAllText("player.txt", temTEXT & vbNewLine)
                         System.IO.File.AppendAllText(temTEXT & ".txt", ("5,5,2,2,0,3,0,0,0,0,0,1,300"))
 
                         For Each ctrl In Me.Parent.Controls

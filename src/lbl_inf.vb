@@ -176,13 +176,13 @@ Public Class lbl_inf : Inherits Label
 
 
         ' player.txt lists one player name per line, and each name has its own file that is read
-        ' below.
+        ' below. Each name is followed by vbNewLine, so the last piece is empty and is no player.
         allFolder = IO.File.ReadAllText("player.txt")
         players = Split(allFolder, vbNewLine)
         ReDim allScore(UBound(players))
 
 
-        For i = 0 To UBound(players)
+        For i = 0 To UBound(players) - 1
             Dim Folder As String = IO.File.ReadAllText(players(i) + ".txt")
             Dim splitFolder() As String = Split(Folder, ",")
             ' The score is the thirteenth comma-separated field; a file with fewer fields throws
