@@ -17,7 +17,7 @@ Public Class Form3
         Btn_goTo2.sell()
         ' The save file is one line of 13 comma-separated fields, read here by position; fields 3
         ' and 4 are the young and adult civet counts. A file with fewer fields throws on the
-        ' index, so keep this order matched to the writes in both click handlers.
+        ' index, so keep this order matched to the writes in the shop click handler and save().
         Dim carray() As String = Split(File.ReadAllText(player + ".txt"), ",")
         Lbl_inf1.Vegetable("new", carray(0))
         Lbl_inf2.Fruit("new", carray(1))
