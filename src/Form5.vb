@@ -40,18 +40,18 @@ Public Class Form5
 
         If Label2.Text = "Civet" Then
             ' Owning 5 and asking 3 gives 8, over the limit.
-            total = civet + TextBox1.Text
+            total = civet + Val(TextBox1.Text)
             If total > 7 Then
                 MsgBox("you can only have up to 7 civet")
             ElseIf Label4.Text <= money Then
-                Form4.Cart1.buy(Label2.Text, TextBox1.Text, Label4.Text)
+                Form4.Cart1.buy(Label2.Text, Val(TextBox1.Text), Label4.Text)
                 Me.Close()
             Else
                 MsgBox("Your don't have enough money")
             End If
         Else
             If Label4.Text <= money Then
-                Form4.Cart1.buy(Label2.Text, TextBox1.Text, Label4.Text)
+                Form4.Cart1.buy(Label2.Text, Val(TextBox1.Text), Label4.Text)
                 Me.Close()
             Else
                 MsgBox("Your don't have enough money")

@@ -28,4 +28,13 @@ Public Class CartTests : Inherits GameTest
         Assert.Equal(3, Civets(farm).Length)
         Assert.True(farm.Timer1.Enabled)
     End Sub
+
+    <Fact>
+    Public Sub AnEmptyQuantityBuysNothing()
+        Play("p", "5,5,2,2,0,3,0,0,0,0,0,1,300")
+        Click(MyProject.Forms.Form3.Btn_goTo1)
+        Buy(MyProject.Forms.Form4.Shop1, "")
+        Buy(MyProject.Forms.Form4.Shop4, "")
+        Assert.Equal("5,5,2,2,0,3,0,0,0,0,0,1,300", File.ReadAllText("p.txt"))
+    End Sub
 End Class
