@@ -13,10 +13,10 @@ Public Class Form5
     Private Sub TextBox1_TextChanged(sender As Object, e As EventArgs) Handles TextBox1.TextChanged
 
         ' Price 50 and quantity 3 show 150.
-        If TextBox1.Text = "" Then
+        If Val(TextBox1.Text) < 1 Then
             Label4.Text = price * 0
-        ElseIf TextBox1.Text >= 1 Then
-            Label4.Text = price * TextBox1.Text
+        ElseIf Val(TextBox1.Text) >= 1 Then
+            Label4.Text = price * Val(TextBox1.Text)
         End If
 
     End Sub

@@ -30,10 +30,12 @@ Public Class CartTests : Inherits GameTest
     End Sub
 
     <Fact>
-    Public Sub AnEmptyQuantityBuysNothing()
+    Public Sub AnEmptyZeroOrNonNumericQuantityBuysNothing()
         Play("p", "5,5,2,2,0,3,0,0,0,0,0,1,300")
         Click(MyProject.Forms.Form3.Btn_goTo1)
-        Buy(MyProject.Forms.Form4.Shop1, "")
+        For Each quantity In {"", "0", "a"}
+            Buy(MyProject.Forms.Form4.Shop1, quantity)
+        Next
         Buy(MyProject.Forms.Form4.Shop4, "")
         Assert.Equal("5,5,2,2,0,3,0,0,0,0,0,1,300", File.ReadAllText("p.txt"))
     End Sub
