@@ -15,7 +15,7 @@ Public Class Form5
         ' Price 50 and quantity 3 show 150.
         If Val(TextBox1.Text) < 1 Then
             Label4.Text = price * 0
-        ElseIf Val(TextBox1.Text) >= 1 Then
+        Else
             Label4.Text = price * Val(TextBox1.Text)
         End If
 
