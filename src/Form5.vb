@@ -14,7 +14,7 @@ Public Class Form5
 
         ' Price 50 and quantity 3 show 150.
         If Val(TextBox1.Text) < 1 Then
-            Label4.Text = price * 0
+            Label4.Text = 0
         Else
             Label4.Text = price * Val(TextBox1.Text)
         End If
@@ -27,10 +27,10 @@ Public Class Form5
         price = Label4.Text
 
         ' Field 12 of the save file is money; fields 3 and 4 sum to civets owned.
-        Dim x As String() = Split(File.ReadAllText(xPlay & ".txt"), ",")
-        money = x(12)
+        Dim fields As String() = Split(File.ReadAllText(xPlay & ".txt"), ",")
+        money = fields(12)
 
-        civet = civet + x(3) + x(4)
+        civet = civet + fields(3) + fields(4)
 
         Me.Refresh()
     End Sub
