@@ -60,10 +60,7 @@ Public Class btn_goTo
                 End If
             Next
             If Not temTEXT = "" Then
-                ' File.Exists returns a Boolean, stored here as the string "True" or "False" and
-                ' compared as text below.
-                Dim checkfile As String = System.IO.File.Exists(temTEXT & ".txt")
-                If checkfile = "True" Then
+                If System.IO.File.Exists(temTEXT & ".txt") Then
                     MsgBox("This name has been registered")
                 Else
                     'now we check the player.txt to check how many player registered
@@ -101,10 +98,9 @@ Public Class btn_goTo
                     GetlblName = ctrl.text
                 End If
             Next
-            Dim CheckPlayer As String = System.IO.File.Exists(GetlblName & ".txt")
             If GetlblName = "" Then
                 MsgBox("Please choose player first")
-            ElseIf CheckPlayer = "False" Then
+            ElseIf Not System.IO.File.Exists(GetlblName & ".txt") Then
                 MsgBox("This player is not registered")
             Else
                 Form3.Show()
