@@ -126,7 +126,6 @@ Public Class lbl_inf : Inherits Label
             Text = xCivet
         ElseIf act = "add" Then
             xCivetlit += totallittle
-            xCivetadl = xCivetadl
             xCivet = xCivetadl + xCivetlit
             Text = xCivet
         ElseIf act = "min" Then
@@ -168,7 +167,7 @@ Public Class lbl_inf : Inherits Label
 
     Public Sub bestScore(kind As String)
 
-        Dim allFolder As String
+        Dim allPlayers As String
         Dim total As Integer
         Dim players() As String
         Dim allScore() As Integer
@@ -177,17 +176,17 @@ Public Class lbl_inf : Inherits Label
 
         ' player.txt lists one player name per line, and each name has its own file that is read
         ' below. Each name is followed by vbNewLine, so the last piece is empty and is no player.
-        allFolder = IO.File.ReadAllText("player.txt")
-        players = Split(allFolder, vbNewLine)
+        allPlayers = IO.File.ReadAllText("player.txt")
+        players = Split(allPlayers, vbNewLine)
         ReDim allScore(UBound(players))
 
 
         For i = 0 To UBound(players) - 1
-            Dim Folder As String = IO.File.ReadAllText(players(i) + ".txt")
-            Dim splitFolder() As String = Split(Folder, ",")
+            Dim save As String = IO.File.ReadAllText(players(i) + ".txt")
+            Dim fields() As String = Split(save, ",")
             ' The score is the thirteenth comma-separated field; a file with fewer fields throws
             ' here.
-            allScore(i) = splitFolder(12)
+            allScore(i) = fields(12)
 
         Next
 
