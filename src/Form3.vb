@@ -51,13 +51,13 @@ Public Class Form3
         Next
 
         Dim civet As Integer = 0
-        Dim littleBee As Integer = 0
+        Dim littleCount As Integer = 0
         For Each obj In Me.Controls
             If TypeOf obj Is civet Then
                 ' A civet whose Name contains neither "little" nor "adult" is left out of both
                 ' saved counts.
                 If obj.Name.Contains("little") Then
-                    littleBee += 1
+                    littleCount += 1
                 ElseIf obj.Name.Contains("adult") Then
                     civet += 1
                 End If
@@ -66,7 +66,7 @@ Public Class Form3
         Next
         ' Civet counts come from the controls on the form, not from Lbl_inf4, so the file records
         ' the civets actually shown.
-        File.WriteAllText(player + ".txt", Lbl_inf1.Text & "," & Lbl_inf2.Text & "," & Lbl_inf3.Text & "," & littleBee & "," & civet & "," & Lbl_inf5.Text & "," & Lbl_coffee1.Text & "," & Lbl_inf6.Text & "," & Lbl_coffee2.Text & "," & Lbl_inf7.Text & "," & Lbl_coffee3.Text & "," & Lbl_inf8.Text & "," & Lbl_cash1.Text)
+        File.WriteAllText(player + ".txt", Lbl_inf1.Text & "," & Lbl_inf2.Text & "," & Lbl_inf3.Text & "," & littleCount & "," & civet & "," & Lbl_inf5.Text & "," & Lbl_coffee1.Text & "," & Lbl_inf6.Text & "," & Lbl_coffee2.Text & "," & Lbl_inf7.Text & "," & Lbl_coffee3.Text & "," & Lbl_inf8.Text & "," & Lbl_cash1.Text)
         Form4.player(player)
         Form4.Cart1.player(player)
         Form4.Show()
@@ -81,17 +81,17 @@ Public Class Form3
 
     Private Sub save()
         Dim civet As Integer = 0
-        Dim littleBee As Integer = 0
+        Dim littleCount As Integer = 0
         For Each obj In Me.Controls
             If TypeOf obj Is civet Then
                 If obj.Name.Contains("little") Then
-                    littleBee += 1
+                    littleCount += 1
                 ElseIf obj.Name.Contains("adult") Then
                     civet += 1
                 End If
             End If
         Next
-        File.WriteAllText(player + ".txt", Lbl_inf1.Text & "," & Lbl_inf2.Text & "," & Lbl_inf3.Text & "," & littleBee & "," & civet & "," & Lbl_inf5.Text & "," & Lbl_coffee1.Text & "," & Lbl_inf6.Text & "," & Lbl_coffee2.Text & "," & Lbl_inf7.Text & "," & Lbl_coffee3.Text & "," & Lbl_inf8.Text & "," & Lbl_cash1.Text)
+        File.WriteAllText(player + ".txt", Lbl_inf1.Text & "," & Lbl_inf2.Text & "," & Lbl_inf3.Text & "," & littleCount & "," & civet & "," & Lbl_inf5.Text & "," & Lbl_coffee1.Text & "," & Lbl_inf6.Text & "," & Lbl_coffee2.Text & "," & Lbl_inf7.Text & "," & Lbl_coffee3.Text & "," & Lbl_inf8.Text & "," & Lbl_cash1.Text)
     End Sub
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
@@ -145,8 +145,8 @@ Public Class Form3
     Public Sub addCivetlit(ByVal number As Integer)
 
         Dim civetCount As Integer = 0
-        Dim addCivet As civet = New civet()
-        addCivet.Top = Positian(0)
+        Dim newCivet As civet = New civet()
+        newCivet.Top = Positian(0)
         For Each obj In Me.Controls
             If TypeOf obj Is civet Then
                 If obj.top = Positian(0) Then
@@ -155,10 +155,10 @@ Public Class Form3
             End If
         Next
         If civetCount < 5 Then
-            addCivet.Left = 5 + civetCount * 160
+            newCivet.Left = 5 + civetCount * 160
         Else
             civetCount = 0
-            addCivet.Top = Positian(1)
+            newCivet.Top = Positian(1)
             For Each obj In Me.Controls
                 If TypeOf obj Is civet Then
                     If obj.top = Positian(1) Then
@@ -167,12 +167,12 @@ Public Class Form3
                 End If
             Next
             If civetCount < 5 Then
-                addCivet.Left = 5 + civetCount * 160
+                newCivet.Left = 5 + civetCount * 160
             End If
         End If
 
-        addCivet.Name = addCivet.Name & number
-        Me.Controls.Add(addCivet)
+        newCivet.Name = newCivet.Name & number
+        Me.Controls.Add(newCivet)
     End Sub
     Public Sub refreshPage()
 
