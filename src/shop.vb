@@ -71,13 +71,13 @@ Public Class shop
         End If
         ' One of the setup methods must run first so xplay is set. A missing save file, or fewer
         ' than twelve comma-separated fields, throws here.
-        Dim vpp() As String = Split(IO.File.ReadAllText(xplay & ".txt"), ",")
+        Dim fields() As String = Split(IO.File.ReadAllText(xplay & ".txt"), ",")
         ' Arabica unlocks at level 25. Robusta below 25 is caught here, so the next branch only
         ' handles robusta from 25 to 49, unlocking it at 50.
-        If (Me.Name = "arabica" Or Me.Name = "robusta") And vpp(11) < 25 Then
+        If (Me.Name = "arabica" Or Me.Name = "robusta") And fields(11) < 25 Then
             MsgBox("This item is locked")
 
-        ElseIf Me.Name = "robusta" And vpp(11) < 50 Then
+        ElseIf Me.Name = "robusta" And fields(11) < 50 Then
 
             MsgBox("This item is locked")
 
