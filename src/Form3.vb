@@ -17,7 +17,7 @@ Public Class Form3
         Btn_goTo2.sell()
         ' The save file is one line of 13 comma-separated fields, read here by position; fields 3
         ' and 4 are the young and adult civet counts. A file with fewer fields throws on the
-        ' index, so keep this order matched to the writes in the shop click handler and save().
+        ' index, so keep this order matched to the write in save().
         Dim carray() As String = Split(File.ReadAllText(player + ".txt"), ",")
         Lbl_inf1.Vegetable("new", carray(0))
         Lbl_inf2.Fruit("new", carray(1))
@@ -50,23 +50,7 @@ Public Class Form3
             End If
         Next
 
-        Dim civet As Integer = 0
-        Dim littleCount As Integer = 0
-        For Each obj In Me.Controls
-            If TypeOf obj Is civet Then
-                ' A civet whose Name contains neither "little" nor "adult" is left out of both
-                ' saved counts.
-                If obj.Name.Contains("little") Then
-                    littleCount += 1
-                ElseIf obj.Name.Contains("adult") Then
-                    civet += 1
-                End If
-
-            End If
-        Next
-        ' Civet counts come from the controls on the form, not from Lbl_inf4, so the file records
-        ' the civets actually shown.
-        File.WriteAllText(player + ".txt", Lbl_inf1.Text & "," & Lbl_inf2.Text & "," & Lbl_inf3.Text & "," & littleCount & "," & civet & "," & Lbl_inf5.Text & "," & Lbl_coffee1.Text & "," & Lbl_inf6.Text & "," & Lbl_coffee2.Text & "," & Lbl_inf7.Text & "," & Lbl_coffee3.Text & "," & Lbl_inf8.Text & "," & Lbl_cash1.Text)
+        save()
         Form4.player(player)
         Form4.Cart1.player(player)
         Form4.Show()
@@ -84,6 +68,8 @@ Public Class Form3
         Dim littleCount As Integer = 0
         For Each obj In Me.Controls
             If TypeOf obj Is civet Then
+                ' A civet whose Name contains neither "little" nor "adult" is left out of both
+                ' saved counts.
                 If obj.Name.Contains("little") Then
                     littleCount += 1
                 ElseIf obj.Name.Contains("adult") Then
@@ -91,6 +77,8 @@ Public Class Form3
                 End If
             End If
         Next
+        ' Civet counts come from the controls on the form, not from Lbl_inf4, so the file records
+        ' the civets actually shown.
         File.WriteAllText(player + ".txt", Lbl_inf1.Text & "," & Lbl_inf2.Text & "," & Lbl_inf3.Text & "," & littleCount & "," & civet & "," & Lbl_inf5.Text & "," & Lbl_coffee1.Text & "," & Lbl_inf6.Text & "," & Lbl_coffee2.Text & "," & Lbl_inf7.Text & "," & Lbl_coffee3.Text & "," & Lbl_inf8.Text & "," & Lbl_cash1.Text)
     End Sub
 
